@@ -1,0 +1,2 @@
+namespace exercise4_2.My {
+}
