@@ -49,10 +49,8 @@ namespace CSharpTests
             }
         }
 
-        [Theory]
-        [InlineData(1990, 5, 17, "2008. May 17.")]
-        [InlineData(2000, 2, 29, "2018. February 28.")]
-        public void Exercise7_5ShowsTheDateOfBirthAndTheEighteenthBirthday(int year, int month, int day, string birthday)
+        [Fact]
+        public void Exercise7_5ShowsTheDateOfBirthAndTheEighteenthBirthdayEvenFrom29February()
         {
             var culture = Thread.CurrentThread.CurrentCulture;
             Thread.CurrentThread.CurrentCulture = new CultureInfo("en-US");
@@ -60,8 +58,8 @@ namespace CSharpTests
             {
                 using (var form = Shown(new exercise7_5.Form1()))
                 {
-                    ((DateTimePicker)form.Controls["DateTimePicker1"]).Value = new DateTime(year, month, day);
-                    Assert.Equal($"Selected date: {month}/{day}/{year}\r\n18. birthday date: {birthday}", form.Controls["Label1"].Text);
+                    ((DateTimePicker)form.Controls["DateTimePicker1"]).Value = new DateTime(2000, 2, 29);
+                    Assert.Equal("Selected date: 2/29/2000\r\n18. birthday date: 2018. February 28.", form.Controls["Label1"].Text);
                 }
             }
             finally

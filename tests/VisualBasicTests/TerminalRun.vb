@@ -24,6 +24,7 @@ Friend Class TerminalRun
                                     c = Program.StandardOutput.Read()
                                 End While
                             End Sub)
+        Reader.IsBackground = True
         Reader.Start()
     End Sub
 
