@@ -10,6 +10,7 @@ Public Class ConsoleTests
         Assert.False(run.Ended(2))
         run.Type("q")
         Assert.True(run.Ended(20))
+        Assert.Equal(0, run.ExitCode)
     End Sub
 
     <Fact>
@@ -18,6 +19,7 @@ Public Class ConsoleTests
         run.WaitFor("Rectangle")
         run.Type(vbLf)
         Assert.True(run.Ended(20))
+        Assert.Equal(0, run.ExitCode)
         Assert.Equal(31 * 31 + 19 * 21, run.Output.Count(Function(c) c = " "c))
     End Sub
 

@@ -54,6 +54,12 @@ Friend Class TerminalRun
     Function Ended(seconds As Integer) As Boolean
         If Not Program.WaitForExit(seconds * 1000) Then Return False
         Reader.Join()
-        Return Program.ExitCode = 0
+        Return True
     End Function
+
+    ReadOnly Property ExitCode As Integer
+        Get
+            Return Program.ExitCode
+        End Get
+    End Property
 End Class
