@@ -28,7 +28,18 @@ namespace exercise4_2 {
         private void Button1_Click(object sender, EventArgs e) {
             this.Label1.Text = "";
             int j;
-            int Ns = global::Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(this.TextBox1.Text);
+            int Ns;
+            try {
+                Ns = global::Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(this.TextBox1.Text);
+            } catch (Exception ex) when (ex is InvalidCastException || ex is OverflowException) {
+                global::System.Windows.Forms.MessageBox.Show("N must be a whole number!", "Message");
+                return;
+            }
+
+            if (Ns > this.IntArray.GetUpperBound(0)) {
+                global::System.Windows.Forms.MessageBox.Show("N can be at most " + global::Microsoft.VisualBasic.CompilerServices.Conversions.ToString(this.IntArray.GetUpperBound(0)) + "!", "Message");
+                return;
+            }
 
             this.Stopper.Reset();
             this.Stopper.Start();

@@ -19,7 +19,17 @@ namespace exercise2a
 
             if (Count <= NumberOfElements)
             {
-                IntArray[I, J] = Conversions.ToInteger(TextBox1.Text);
+                try
+                {
+                    IntArray[I, J] = Conversions.ToInteger(TextBox1.Text);
+                }
+                catch (Exception ex) when (ex is InvalidCastException || ex is OverflowException)
+                {
+                    // Not a whole number: the press takes no element.
+                    Count -= 1;
+                    MessageBox.Show("Enter a whole number!", "Message");
+                    return;
+                }
                 Label1.Text = Label1.Text + Conversions.ToString(IntArray[I, J]) + " ";
                 J += 1;
                 TextBox1.Focus();

@@ -69,23 +69,34 @@ namespace CSharpTests
         }
 
         [Fact]
-        public void Exercise4_2FillShowsTheIdentityMatrixThenTheElapsedTicks()
+        public void Exercise4_2FillShowsTheIdentityMatrixThenTheElapsedTicksAndRefusesAnNItCannotFill()
         {
             using (var form = Shown(new exercise4_2.Form1()))
             {
+                var fill = (Button)form.Controls["Button1"];
                 form.Controls["TextBox1"].Text = "3";
-                var caption = CloseMessageBoxDuring(((Button)form.Controls["Button1"]).PerformClick);
+                var caption = CloseMessageBoxDuring(fill.PerformClick);
                 Assert.Equal("1 0 0 \r\n0 1 0 \r\n0 0 1 \r\n", form.Controls["Label1"].Text);
                 Assert.Equal("Elapsed ticks", caption);
+
+                foreach (var n in new[] { "", "101" })
+                {
+                    form.Controls["TextBox1"].Text = n;
+                    Assert.Equal("Message", CloseMessageBoxDuring(fill.PerformClick));
+                    Assert.Equal("", form.Controls["Label1"].Text);
+                }
             }
         }
 
         [Fact]
-        public void Exercise2aReadFillsTwoRowsOfThreeThenReportsTheArrayFull()
+        public void Exercise2aReadFillsTwoRowsOfThreeThenReportsTheArrayFullAndAnEmptyBoxTakesNoElement()
         {
             using (var form = Shown(new exercise2a.Form1()))
             {
                 var read = (Button)form.Controls["Button1"];
+                Assert.Equal("Message", CloseMessageBoxDuring(read.PerformClick));
+                Assert.Equal("", form.Controls["Label1"].Text);
+
                 for (int n = 1; n <= 6; n++)
                 {
                     form.Controls["TextBox1"].Text = n.ToString();
