@@ -7,7 +7,7 @@ namespace exercise2a
 {
     public partial class Form1
     {
-        const int NumbeOfColumns = 3, NumberOfRows = 2, NumberOfElements = NumbeOfColumns * NumberOfRows;
+        const int NumberOfColumns = 3, NumberOfRows = 2, NumberOfElements = NumberOfColumns * NumberOfRows;
 
         int[,] IntArray;
         byte I, J, Count;
@@ -37,7 +37,7 @@ namespace exercise2a
 
                 // After column 3, J becomes 4, which moves input to the next row and ends the
                 // label's line.
-                if (J > NumbeOfColumns)
+                if (J > NumberOfColumns)
                 {
                     I += 1;
                     J = 1;
