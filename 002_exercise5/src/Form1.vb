@@ -4,7 +4,7 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim i, j, k As Integer
-        Dim Doboz_Gyuru As String = ""
+        Dim TableText As String = ""
         NumberOfRows = 1 + Distances.Distance.GetUpperBound(0)
         NumberOfColumns = 1 + Distances.Distance.GetUpperBound(1)
 
@@ -12,10 +12,10 @@ Public Class Form1
             For j = 0 To NumberOfColumns - 1
                 Vector(i * NumberOfColumns + j) = Distances.Distance(i, j)
                 k = Vector(i * NumberOfColumns + j)
-                Doboz_Gyuru = Doboz_Gyuru & (String.Format(" {0,3}", k))
+                TableText = TableText & (String.Format(" {0,3}", k))
             Next j
-            Doboz_Gyuru = Doboz_Gyuru & vbNewLine
+            TableText = TableText & vbNewLine
         Next i
-        Label1.Text = Doboz_Gyuru
+        Label1.Text = TableText
     End Sub
 End Class
