@@ -34,12 +34,10 @@ namespace exercise7a
 				if ((WhatSays[0] == !WhatSays[1]) && (WhatSays[1] == !WhatSays[2]) && (WhatSays[2] == (!WhatSays[0] && !WhatSays[1]))) {
 					person = 0;
 					do {
-						Label tmp = Label1;
-						tmp.Text = tmp.Text + People[person] + ": " + Conversions.ToString(WhatSays[person]) + " ";
+						Label1.Text += People[person] + ": " + Conversions.ToString(WhatSays[person]) + " ";
 						person = checked(person + 1);
 					} while (!(person > 2));
-					Label tmp1 = Label1;
-					tmp1.Text = tmp1.Text + "\r\n";
+					Label1.Text += "\r\n";
 				}
 				i = i + 1.0;
 			} while (!(i > 7.0));

@@ -27,7 +27,6 @@ namespace exercise4_2 {
 
         private void Button1_Click(object sender, EventArgs e) {
             this.Label1.Text = "";
-            int j;
             int Ns;
             try {
                 Ns = global::Microsoft.VisualBasic.CompilerServices.Conversions.ToInteger(this.TextBox1.Text);
@@ -43,24 +42,20 @@ namespace exercise4_2 {
 
             this.Stopper.Reset();
             this.Stopper.Start();
-            for (int i = 1, loopTo = Ns; i <= loopTo; i++) {
-                for (int loopTo1 = Ns, j1 = 1; j1 <= loopTo1; j1++) {
-                    j = j1;
+            for (int i = 1; i <= Ns; i++) {
+                for (int j = 1; j <= Ns; j++) {
                     this.IntArray[i, j] = 0;
                 }
             }
 
-            for (int i = 1, loopTo2 = Ns; i <= loopTo2; i++)
+            for (int i = 1; i <= Ns; i++)
                 this.IntArray[i, i] = 1;
             this.Stopper.Stop();
 
-            string TextToDisplay;
-            int k;
-            TextToDisplay = "";
-            for (int i = 1, loopTo3 = Ns; i <= loopTo3; i++) {
-                for (int loopTo4 = Ns, j2 = 1; j2 <= loopTo4; j2++) {
-                    k = j2;
-                    TextToDisplay = TextToDisplay + global::Microsoft.VisualBasic.CompilerServices.Conversions.ToString(this.IntArray[i, k]) + " ";
+            string TextToDisplay = "";
+            for (int i = 1; i <= Ns; i++) {
+                for (int j = 1; j <= Ns; j++) {
+                    TextToDisplay += global::Microsoft.VisualBasic.CompilerServices.Conversions.ToString(this.IntArray[i, j]) + " ";
                 }
 
                 TextToDisplay += global::Microsoft.VisualBasic.Constants.vbCrLf;
