@@ -74,7 +74,7 @@ namespace exercise7a.My
 					return true;
 				}
 
-				if ((object)Instance == null || Instance.IsDisposed) {
+				if (Instance == null || Instance.IsDisposed) {
 					if ((m_FormBeingCreated != null)) {
 						if (m_FormBeingCreated.ContainsKey(typeof(T)) == true) {
 							throw new global::System.InvalidOperationException(global::Microsoft.VisualBasic.CompilerServices.Utils.GetResourceString("WinForms_RecursiveFormCreate"));
@@ -187,7 +187,7 @@ namespace exercise7a.My
 			[global::System.Diagnostics.DebuggerHidden()]
 			static T Create__Instance__<T>(T instance) where T : new()
 			{
-				if ((object)instance == null) {
+				if (instance == null) {
 					return new T();
 				} else {
 					return instance;
@@ -217,7 +217,7 @@ namespace exercise7a.My
 			internal T GetInstance {
 				[global::System.Diagnostics.DebuggerHidden()]
 				get {
-					if ((object)m_ThreadStaticValue == null) {
+					if (m_ThreadStaticValue == null) {
 						m_ThreadStaticValue = new T();
 					}
 					return m_ThreadStaticValue;
